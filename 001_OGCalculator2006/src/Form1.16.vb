@@ -170,6 +170,11 @@ Partial Public Class Form1
                     meta1.Text = "2000000"
                     crista1.Text = "4000000"
                     deuteri1.Text = "2000000"
+                Case 11 'terraformer
+                    ayuda_edificios.Text = "As planetary infrastructure grew across the galaxies, traditional building and engineering could no longer supply the space that new structures needed. A small group of high-energy physicists and nanotechnicians found the answer: the Terraformer. Fed with huge amounts of energy, it can raise whole continents, and the nanobots it builds keep the new areas stable and usable." & vbLf & vbLf & "Level 1 needs 1000 units of available energy, and every further level twice as much as the one before"
+                    meta1.Text = "50000"
+                    crista1.Text = "0"
+                    deuteri1.Text = "100000"
             End Select
         End If
 
