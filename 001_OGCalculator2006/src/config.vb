@@ -8,7 +8,7 @@ Public Class config
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
@@ -36,7 +36,7 @@ Public Class config
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             guardar_cambios()
-            Me.Hide()
+            Me.Close()
         Catch ex As Exception
             MsgBox("Se ha producido un error inesperado, imposible guardar la configuración", MsgBoxStyle.Critical, "Configuración")
         End Try

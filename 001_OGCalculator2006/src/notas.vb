@@ -12,7 +12,7 @@ Partial Public Class notas
     Dim user As String
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
@@ -108,8 +108,9 @@ Partial Public Class notas
         Print(1, mensaje7.Text)
         FileClose()
 
-        ' Hides the form instead of closing it, so the instance and its text stay in memory.
-        Me.Hide()
+        ' Close ends ShowDialog: a modal form is only hidden, so the instance and its text stay in
+        ' memory. Hide would leave the main window disabled under Mono.
+        Me.Close()
     End Sub
 
     ''' <summary>
