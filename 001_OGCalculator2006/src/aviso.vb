@@ -7,12 +7,15 @@ Public Class aviso
         InitializeComponent()
     End Sub
 
-    'Salir: se cierra la ventana principal, que vacía actual.ogc y termina el programa
+    'Salir: como al cerrar la ventana principal, se vacía actual.ogc y termina el programa
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Application.OpenForms("Form1").Close()
+        FileOpen(1, "actual.ogc", OpenMode.Output)
+        Print(1, "")
+        FileClose()
+        End
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class
