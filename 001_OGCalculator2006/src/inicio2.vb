@@ -116,6 +116,7 @@ Public Class inicio2
     End Sub
     'Método que se realiza al producirse un fallo en la conexión
     Public Sub noconectado()
+        breintentar.Visible = True
         estado.BackColor = Color.Firebrick
         estado2.Text = "Imposible conectar con el servidor"
         MsgBox("Esta versión de OGAME CALCULATOR requiere conexión a internet para un correcto funcionamiento" + vbLf + _
