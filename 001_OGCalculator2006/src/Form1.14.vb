@@ -339,10 +339,10 @@ Partial Public Class Form1
         Dim informacion_dir2 As StreamReader
         Dim informacion_dir3 As StreamReader
         Dim informacion_dir4 As StreamReader
+        Dim informacion_dir1 As StreamReader
 
-        ' The game, alliance and forum files are recreated with defaults first. After that,
-        ' cargar_config below can still fail on a missing _internet.ogc, because nothing recreates
-        ' that file, and the program then ends.
+        ' The four address files are recreated with defaults first, so cargar_config below finds
+        ' them all.
         Try
             informacion_dir4 = New StreamReader(user & "_ogameURL.ogc")
             dir4 = informacion_dir4.ReadToEnd
@@ -374,6 +374,17 @@ Partial Public Class Form1
             dir3 = def3
             FileOpen(1, user & "_foro.ogc", OpenMode.Output)
             Print(1, dir3)
+            FileClose()
+        End Try
+
+        Try
+            informacion_dir1 = New StreamReader(user & "_internet.ogc")
+            dir1 = informacion_dir1.ReadToEnd
+            informacion_dir1.Close()
+        Catch ex As Exception
+            dir1 = def1
+            FileOpen(1, user & "_internet.ogc", OpenMode.Output)
+            Print(1, dir1)
             FileClose()
         End Try
 
