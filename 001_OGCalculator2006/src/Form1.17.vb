@@ -21,8 +21,7 @@ Partial Public Class Form1
         graviton.Visible = False
 
         ' The two Select blocks are indexed by list position, so each case number must match the
-        ' order of entries in ListBox4 for the active language. The Spanish block handles indexes
-        ' 0 to 14 and the English block handles 0 to 12.
+        ' order of entries in ListBox4 for the active language. Both blocks handle indexes 0 to 14.
         If Idioma = 1 Then
 
             Select Case selec
@@ -196,6 +195,16 @@ Partial Public Class Form1
                     meta7.Text = "2000"
                     crista7.Text = "4000"
                     deuteri7.Text = "600"
+                Case 13
+                    ayuda_tech.Text = "Special alloys make ship hulls stronger. Once an alloy has proved itself, its molecular structure can be changed to improve how it behaves in combat and to take in the latest discoveries. Every level of armour technology raises hull strength by 10% of its base value."
+                    meta7.Text = "1000"
+                    crista7.Text = "0"
+                    deuteri7.Text = "0"
+                Case 14
+                    ayuda_tech.Text = "This network lets the scientists of your planets work together. Every level researched links one more of your highest research labs to the network, and the levels of all linked labs are added up. A lab takes part in a research only if it has the level that research requires."
+                    meta7.Text = "240000"
+                    crista7.Text = "400000"
+                    deuteri7.Text = "160000"
             End Select
 
         End If
