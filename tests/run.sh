@@ -7,6 +7,9 @@ dotnet build OGCalculator2006.slnx
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 cd out/tests
 # One runner a test assembly: Mono's WinForms does not survive a second AppDomain in one process.
-for t in OGCalculator2006.Tests.exe Modulos.Tests.exe; do
-  MONO_IOMAP=all mono "$runner" "$t" -noshadow
+# The code's End stops a runner at once with exit code 0, so a missing report counts as a failure.
+for t in OGCalculator2006.Tests Modulos.Tests; do
+  rm -f "$t.xml"
+  MONO_IOMAP=all mono "$runner" "$t.exe" -noshadow -xml "$t.xml"
+  test -s "$t.xml" || { echo "$t: the test run ended before its report" >&2; exit 1; }
 done

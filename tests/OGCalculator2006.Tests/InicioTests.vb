@@ -1,8 +1,24 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>La ventana de inicio de sesión inicio2 (L1 a L5).</summary>
 Public Class InicioTests
     Public Sub New()
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    End Sub
+
+    ''' <summary>Abre la ventana de inicio y espera a que la comprobación del servidor active los campos.</summary>
+    Private Shared Function Abrir() As OGCalculator2006.inicio2
+        Dim inicio As New OGCalculator2006.inicio2
+        inicio.Show()
+        Dialogos.Esperar(Function() inicio.Button1.Visible)
+        Return inicio
+    End Function
+
+    Private Shared Sub Acceder(ByVal inicio As OGCalculator2006.inicio2, ByVal nuevo As Boolean, ByVal usuario As String, ByVal clave As String)
+        If nuevo Then inicio.RadioButton2.Checked = True Else inicio.RadioButton1.Checked = True
+        inicio.user.Text = usuario
+        inicio.password.Text = clave
+        inicio.Button1.PerformClick()
     End Sub
 
     Public Shared Sub NuevoUsuario(ByVal d As Dialogos)
@@ -12,13 +28,7 @@ Public Class InicioTests
                                Console.WriteLine("actual=" & File.ReadAllText("actual.ogc"))
                                f.Close()
                            End Sub)
-        Dim inicio As New OGCalculator2006.inicio2
-        inicio.Show()
-        Dialogos.Esperar(Function() inicio.Button1.Visible)
-        inicio.user.Text = "nuevo1"
-        inicio.password.Text = "clave"
-        inicio.RadioButton2.Checked = True
-        inicio.Button1.PerformClick()
+        Acceder(Abrir(), True, "nuevo1", "clave")
     End Sub
 
     <Fact>
@@ -31,10 +41,91 @@ Public Class InicioTests
         Assert.Equal("", File.ReadAllText("actual.ogc"))
     End Sub
 
-    Public Shared Sub Version(ByVal d As Dialogos)
+    <Fact>
+    Public Sub NuevoUsuarioRechazado()
+        File.WriteAllText("existe.us", "clave")
+        File.Delete("otro.us")
+        Using d As New Dialogos
+            Dim inicio As OGCalculator2006.inicio2 = Abrir()
+            Acceder(inicio, True, "existe", "clave")
+            Assert.Equal("Usuario ya existente", inicio.fallo.Text)
+            d.Entradas.Enqueue("distinta")
+            Acceder(inicio, True, "otro", "clave")
+            Assert.Contains("Confirmación errónea", d.Mensajes)
+            Assert.False(File.Exists("otro.us"))
+            inicio.Hide()
+        End Using
+    End Sub
+
+    Public Shared Sub CargarUsuario(ByVal d As Dialogos)
+        File.WriteAllText("cargar1.us", "clave")
+        d.Ventanas.Enqueue(Sub(f) f.Close())
+        Acceder(Abrir(), False, "cargar1", "clave")
+    End Sub
+
+    <Fact>
+    Public Sub CargarUsuarioAbreLaVentanaPrincipal()
+        Assert.Contains("FORM Form1", Dialogos.EnHijo(GetType(InicioTests), NameOf(CargarUsuario)))
+    End Sub
+
+    <Fact>
+    Public Sub CargarUsuarioRechazado()
+        File.WriteAllText("existe.us", "clave")
+        File.Delete("nadie.us")
+        Using d As New Dialogos
+            Dim inicio As OGCalculator2006.inicio2 = Abrir()
+            Acceder(inicio, False, "existe", "mala")
+            Assert.Equal("Contraseña errónea", inicio.fallo.Text)
+            Acceder(inicio, False, "nadie", "clave")
+            Assert.Equal("Usuario No Existente", inicio.fallo.Text)
+            Acceder(inicio, False, "", "clave")
+            Assert.Equal("Falta el nombre de usuario", inicio.fallo.Text)
+            Acceder(inicio, False, "existe", "")
+            Assert.Equal("Falta la contraseña", inicio.fallo.Text)
+            Assert.Empty(d.Ventanas)
+            inicio.Hide()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AyudaReintentarYCreditos()
+        Using d As New Dialogos
+            Dim inicio As OGCalculator2006.inicio2 = Abrir()
+            inicio.Button3.PerformClick()
+            Assert.StartsWith("Bienvenid@ a OGAME CALCULATOR 2006", d.Mensajes.Last())
+            Dim otro As Form = Nothing
+            d.Ventanas.Enqueue(Sub(f)
+                                   otro = f
+                                   f.Close()
+                               End Sub)
+            inicio.breintentar.PerformClick()
+            Assert.IsType(Of OGCalculator2006.inicio2)(otro)
+            Assert.False(inicio.Visible)
+            For Each codigo As String In {"123", "000000000"}
+                d.Entradas.Enqueue(codigo)
+                For i As Integer = 1 To 5
+                    Principal.DobleClic(inicio.estado)
+                Next
+            Next
+            Assert.Equal("Código erróneo", d.Mensajes(d.Mensajes.Count - 2))
+            Assert.StartsWith("Este programa ha sido desarrollado por", d.Mensajes.Last())
+        End Using
+    End Sub
+
+    Public Shared Sub Cancelar(ByVal d As Dialogos)
         Dim inicio As New OGCalculator2006.inicio2
         inicio.Show()
-        Dialogos.Esperar(Function() inicio.Button1.Visible)
+        inicio.Button2.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub CancelarTermina()
+        Dim salida As String = Dialogos.EnHijo(GetType(InicioTests), NameOf(Cancelar))
+        Assert.DoesNotContain("FIN", salida)
+    End Sub
+
+    Public Shared Sub Version(ByVal d As Dialogos)
+        Dim inicio As OGCalculator2006.inicio2 = Abrir()
         Console.WriteLine(inicio.estado2.Text & " nueva=" & inicio.bactualizar.Visible)
         If inicio.bactualizar.Visible Then inicio.bactualizar.PerformClick()
     End Sub
@@ -57,7 +148,7 @@ Public Class InicioTests
         libre.Start()
         Dim puerto As Integer = CType(libre.LocalEndpoint, Net.IPEndPoint).Port
         libre.Stop()
-        Dim servidor As Process = Process.Start("python3", Path.Combine(carpeta, "server.py") & " " & puerto)
+        Dim servidor As Process = Process.Start(New ProcessStartInfo("python3", Path.Combine(carpeta, "server.py") & " " & puerto) With {.UseShellExecute = False, .RedirectStandardError = True})
         Dim camino As String = Environment.GetEnvironmentVariable("PATH")
         Try
             Assert.True(Dialogos.Esperar(Function()

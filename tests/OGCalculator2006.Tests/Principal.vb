@@ -32,6 +32,11 @@ Public Class Principal
         boton.PerformClick()
     End Sub
 
+    ''' <summary>Clic sobre un control, como el de una persona.</summary>
+    Public Shared Sub Clic(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Doble clic sobre un control, como el de una persona.</summary>
     Public Shared Sub DobleClic(ByVal control As Control)
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, New Object() {EventArgs.Empty})
