@@ -63,9 +63,9 @@ namespace Modulos.Tests
 		/// Runs the program's own Main in a child process started in the given folder, for the
 		/// steps that end the process, and returns what it wrote.
 		/// </summary>
-		public static string RunChild(Type form, string folder)
+		public static string RunChild(Type form, string folder, string click = "")
 		{
-			var info = new ProcessStartInfo("mono", "\"" + Assembly.GetExecutingAssembly().Location + "\" " + form.AssemblyQualifiedName.Replace(" ", ""))
+			var info = new ProcessStartInfo("mono", "\"" + Assembly.GetExecutingAssembly().Location + "\" " + form.AssemblyQualifiedName.Replace(" ", "") + " " + click)
 			{
 				UseShellExecute = false,
 				RedirectStandardOutput = true,
@@ -77,8 +77,25 @@ namespace Modulos.Tests
 			return output;
 		}
 
+		/// <summary>
+		/// Child process entry: runs the given form's Main with the dialogs echoed and, when a member
+		/// name follows, clicks that button once the window is up.
+		/// </summary>
 		public static void Main(string[] args)
 		{
+			if (args.Length > 1)
+			{
+				EventHandler click = null;
+				click = delegate
+				{
+					if (Application.OpenForms.Count == 0) return;
+					Application.Idle -= click;
+					Form f = Application.OpenForms[0];
+					Console.WriteLine("CLICK " + args[1]);
+					((Button)f.GetType().GetProperty(args[1], BindingFlags.Instance | BindingFlags.NonPublic).GetValue(f)).PerformClick();
+				};
+				Application.Idle += click;
+			}
 			using (new Dialogs { Echo = true })
 				Type.GetType(args[0]).GetMethod("Main").Invoke(null, null);
 			Console.WriteLine("END");
