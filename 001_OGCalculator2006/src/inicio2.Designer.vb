@@ -196,7 +196,7 @@ Partial Class inicio2
         Me.breintentar.Cursor = System.Windows.Forms.Cursors.Hand
         Me.breintentar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.breintentar.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.breintentar.Location = New System.Drawing.Point(485, 7)
+        Me.breintentar.Location = New System.Drawing.Point(399, 7)
         Me.breintentar.Name = "breintentar"
         Me.breintentar.Size = New System.Drawing.Size(81, 24)
         Me.breintentar.TabIndex = 6

@@ -74,6 +74,9 @@ Public Class InicioTests
         File.Delete("nadie.us")
         Using d As New Dialogos
             Dim inicio As OGCalculator2006.inicio2 = Abrir()
+            Assert.True(inicio.breintentar.Visible)
+            Dim centro As New Point(inicio.Button1.Left + inicio.Button1.Width \ 2, inicio.Button1.Top + inicio.Button1.Height \ 2)
+            Assert.Same(inicio.Button1, inicio.Panel1.GetChildAtPoint(centro))
             Acceder(inicio, False, "existe", "mala")
             Assert.Equal("Contraseña errónea", inicio.fallo.Text)
             Acceder(inicio, False, "nadie", "clave")
