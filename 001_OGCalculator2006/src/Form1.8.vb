@@ -291,7 +291,7 @@ Partial Public Class Form1
         Me.sumaf.BackColor = System.Drawing.SystemColors.Info
         Me.sumaf.Font = New System.Drawing.Font("Verdana", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.sumaf.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.sumaf.Location = New System.Drawing.Point(552, 72)
+        Me.sumaf.Location = New System.Drawing.Point(608, 104)
         Me.sumaf.Name = "sumaf"
         Me.sumaf.Size = New System.Drawing.Size(80, 21)
         Me.sumaf.TabIndex = 39
@@ -323,7 +323,7 @@ Partial Public Class Form1
         Me.suma1.BackColor = System.Drawing.SystemColors.Info
         Me.suma1.Font = New System.Drawing.Font("Verdana", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.suma1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.suma1.Location = New System.Drawing.Point(608, 104)
+        Me.suma1.Location = New System.Drawing.Point(552, 72)
         Me.suma1.Name = "suma1"
         Me.suma1.Size = New System.Drawing.Size(80, 21)
         Me.suma1.TabIndex = 37
