@@ -180,6 +180,11 @@ Partial Public Class Form1
             ' An empty or non-numeric quantity makes CInt throw. A product above the Integer range
             ' throws OverflowException. In both cases the message below is shown.
             calcular3()
+            ' While CheckBox3 is ticked, each successful calculation is also added to the running
+            ' totals and the shopping list, without a separate press of Button50.
+            If CheckBox3.Checked Then
+                acumular1()
+            End If
         Catch ex As Exception
             If Idioma = 1 Then
                 MsgBox("Debes introducir un dato válido" & vbLf & "No puedes introducir valores NO numéricos" & vbLf & "ni tampoco valores demasiado grandes", MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, "Atención")
@@ -187,11 +192,6 @@ Partial Public Class Form1
                 MsgBox("You must introduce a valid value" & vbLf & "The value must be numerical" & vbLf & "and it can`t be so long", MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, "Atention")
             End If
         End Try
-        ' While CheckBox3 is ticked, each calculation is also added to the running totals and the
-        ' shopping list, without a separate press of Button50.
-        If CheckBox3.Checked Then
-            acumular1()
-        End If
     End Sub
     ''' <summary>
     ''' Multiplies the quantity in niv4 by each unit cost and writes the results to meta6, crista6

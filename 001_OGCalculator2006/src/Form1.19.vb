@@ -4,6 +4,7 @@ Partial Public Class Form1
     Private Sub Button55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button55.Click
         Try
             calcular4()
+            If CheckBox4.Checked Then acumular2()
         Catch ex As Exception
             If Idioma = 1 Then
                 MsgBox("Debes introducir un dato válido" & Chr(10) & "No puedes introducir valores NO numéricos" & Chr(10) & "ni tampoco valores demasiado grandes", 48, "Atención")
@@ -11,9 +12,6 @@ Partial Public Class Form1
                 MsgBox("You must introduce a valid value" & Chr(10) & "The value must be numerical" & Chr(10) & "and it can`t be so long", 48, "Atention")
             End If
         End Try
-        ' This runs outside the Try, so with CheckBox4 checked it also runs when calcular4 threw.
-        ' acumular2 reports its own errors.
-        If CheckBox4.Checked Then acumular2()
     End Sub
 
     Private Sub Button56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click

@@ -205,6 +205,37 @@ Public Class CalculadoraTests
         Principal.Pulsar(f.Button53)
         Assert.Empty(f.lcompra2a.Items)
     End Sub
+    ''' <summary>Con la suma automática marcada, un cálculo fallido no añade fila ni cambia los totales; uno correcto sí.</summary>
+    <Fact>
+    Public Sub CalculoFallidoNoAcumula()
+        Using d As New Dialogos
+            Principal.Pulsar(f.Button49)
+            Principal.Pulsar(f.Button53)
+            f.CheckBox3.Checked = True
+            f.CheckBox4.Checked = True
+            f.ListBox2.SelectedIndex = 4
+            f.ListBox3.SelectedIndex = 0
+            For Each caso As Object() In {New Object() {f.niv4, f.Button51, f.lcompra1b, f.ac1, "abc"}, New Object() {f.niv3, f.Button55, f.lcompra2b, f.ac4, ""}}
+                Dim nivel As TextBox = caso(0), boton As Button = caso(1), lista As ListBox = caso(2), total As TextBox = caso(3)
+                nivel.Text = "1"
+                Principal.Pulsar(boton)
+                Dim antes As String = total.Text
+                nivel.Text = caso(4)
+                Principal.Pulsar(boton)
+                Assert.Equal(Invalido, d.Mensajes.Last())
+                Assert.Equal(antes, total.Text)
+                Assert.Equal(New Object() {"x1"}, lista.Items.Cast(Of Object)().ToArray())
+                nivel.Text = "2"
+                Principal.Pulsar(boton)
+                Assert.Equal(New Object() {"x1", "x2"}, lista.Items.Cast(Of Object)().ToArray())
+                Assert.Equal(3 * CInt(antes), CInt(total.Text))
+            Next
+            f.CheckBox3.Checked = False
+            f.CheckBox4.Checked = False
+            Principal.Pulsar(f.Button49)
+            Principal.Pulsar(f.Button53)
+        End Using
+    End Sub
 
     <Fact>
     Public Sub Varios()
