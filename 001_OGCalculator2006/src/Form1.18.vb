@@ -284,15 +284,16 @@ Partial Public Class Form1
             metalsum = metalaux + m1
             crisstalsum = crissaux + c1
             deuteriosum = deuteriosaux + d1
-            ' All three sums are computed before any total is written. If one overflows, none of
-            ' the three totals changes.
+            ' All three sums are computed and the ship is looked up before any total is written. If
+            ' one overflows or no ship is selected, none of the three totals changes.
+            Dim nave As Object = ListBox2.Items(ListBox2.SelectedIndex)
             ac1.Text = metalsum
             ac2.Text = crisstalsum
             ac3.Text = deuteriosum
 
             ' The name column copies the selected ListBox2 item, so the row shows the ship in the
             ' language of the list at the time it was added.
-            lcompra1a.Items.Add(ListBox2.Items(ListBox2.SelectedIndex))
+            lcompra1a.Items.Add(nave)
             ' The quantity column shows niv4's text as typed with an "x" in front, for example
             ' "x12". It is not the parsed number.
             lcompra1b.Items.Add("x" & niv4.Text)

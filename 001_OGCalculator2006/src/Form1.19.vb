@@ -53,13 +53,16 @@ Partial Public Class Form1
             metalt = recm + metal
             cristalt = recc + cristal
             deuteriot = recd + deuterio
+            ' The defence is looked up before any total is written, so with no selection the
+            ' totals stay as they were.
+            Dim defensa As Object = ListBox3.Items(ListBox3.SelectedIndex)
             ac4.Text = Fix(metalt)
             ac5.Text = Fix(cristalt)
             ac6.Text = Fix(deuteriot)
             ' A row holds the item name, "x" plus the level, then the metal, crystal and deuterium
             ' costs as text. Button13 parses those stored strings back, so it subtracts exactly
             ' what was added here.
-            lcompra2a.Items.Add(ListBox3.Items(ListBox3.SelectedIndex))
+            lcompra2a.Items.Add(defensa)
             lcompra2b.Items.Add("x" + niv3.Text)
             lcompra2c.Items.Add(meta4.Text)
             lcompra2d.Items.Add(crista4.Text)
@@ -149,7 +152,16 @@ Partial Public Class Form1
 
     Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
         Dim nivel As Integer
-        nivel = CInt(TextBox5.Text)
+        Try
+            nivel = CInt(TextBox5.Text)
+        Catch ex As Exception
+            If Idioma = 1 Then
+                MsgBox("Debes introducir un dato válido" & Chr(10) & "No puedes introducir valores NO numéricos" & Chr(10) & "ni tampoco valores demasiado grandes", 48, "Atención")
+            Else
+                MsgBox("You must introduce a valid value" & Chr(10) & "The value must be numerical" & Chr(10) & "and it can`t be so long", 48, "Atention")
+            End If
+            Exit Sub
+        End Try
         If nivel < 0 Or nivel > 14 Then
             If Idioma = 1 Then
                 MsgBox("El Nivel del depositos NO puede ser menor de 0 o mayor de 14", 48, "Atención")

@@ -203,6 +203,14 @@ Public Class CalculadoraTests
         Assert.NotEqual("20000/0/0", totales)
         f.CheckBox4.Checked = False
         Principal.Pulsar(f.Button53)
+        Using d As New Dialogos
+            f.ListBox3.SelectedIndex = -1
+            f.niv3.Text = "10"
+            Principal.Pulsar(f.Button55)
+            Principal.Pulsar(f.Button54)
+            Assert.StartsWith("Se ha producido un error inesperado", d.Mensajes.Last())
+        End Using
+        Assert.Equal("0/0/0", f.ac4.Text & "/" & f.ac5.Text & "/" & f.ac6.Text)
         Assert.Empty(f.lcompra2a.Items)
     End Sub
     ''' <summary>Con la suma automática marcada, un cálculo fallido no añade fila ni cambia los totales; uno correcto sí.</summary>
@@ -258,6 +266,9 @@ Public Class CalculadoraTests
             f.TextBox5.Text = "15"
             Principal.Pulsar(f.Button60)
             Assert.StartsWith("El Nivel del depositos NO puede ser", d.Mensajes.Last())
+            f.TextBox5.Text = ""
+            Principal.Pulsar(f.Button60)
+            Assert.Equal(Invalido, d.Mensajes.Last())
             Principal.Pulsar(f.Button57)
             Assert.Equal("0/0", f.alcance1.Text & "/" & f.TextBox4.Text)
         End Using
