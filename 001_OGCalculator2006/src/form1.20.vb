@@ -65,6 +65,8 @@ Partial Public Class Form1
             FileClose()
             MsgBox("Datos guardados satisfactoriamente", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Aviso")
         Catch ex As Exception
+            ' A failed write skips its FileClose; without this one, file number 1 stays open.
+            FileClose()
             MsgBox("Imposible guardar los datos", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Atención")
         End Try
     End Sub

@@ -54,25 +54,41 @@ Partial Public Class notas
         mensaje6.Font = New Font("Arial", tam, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         mensaje7.Font = New Font("Arial", tam, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 
-        ' Files load in order, and the first one that fails stops the rest; the catch then sets
-        ' the placeholder text.
+        ' Each file is read in its own Try, so a missing file only puts the placeholder text in its
+        ' own box and the other notes still load.
         Try
             mensaje1.LoadFile(user + "_nalianza.ogc", RichTextBoxStreamType.PlainText)
-            mensaje2.LoadFile(user + "_ncoords.ogc", RichTextBoxStreamType.PlainText)
-            mensaje3.LoadFile(user + "_nescombros.ogc", RichTextBoxStreamType.PlainText)
-            mensaje4.LoadFile(user + "_nespionaje.ogc", RichTextBoxStreamType.PlainText)
-            mensaje5.LoadFile(user + "_natacantes.ogc", RichTextBoxStreamType.PlainText)
-
-            mensaje6.LoadFile(user + "_notas.ogc", RichTextBoxStreamType.PlainText)
-            mensaje7.LoadFile(user + "_nbatalla.ogc", RichTextBoxStreamType.PlainText)
-
         Catch ex As Exception
             mensaje1.Text = "No hay datos"
+        End Try
+        Try
+            mensaje2.LoadFile(user + "_ncoords.ogc", RichTextBoxStreamType.PlainText)
+        Catch ex As Exception
             mensaje2.Text = "No hay datos"
+        End Try
+        Try
+            mensaje3.LoadFile(user + "_nescombros.ogc", RichTextBoxStreamType.PlainText)
+        Catch ex As Exception
             mensaje3.Text = "No hay datos"
+        End Try
+        Try
+            mensaje4.LoadFile(user + "_nespionaje.ogc", RichTextBoxStreamType.PlainText)
+        Catch ex As Exception
             mensaje4.Text = "No hay datos"
-
+        End Try
+        Try
+            mensaje5.LoadFile(user + "_natacantes.ogc", RichTextBoxStreamType.PlainText)
+        Catch ex As Exception
+            mensaje5.Text = "No hay datos"
+        End Try
+        Try
+            mensaje6.LoadFile(user + "_notas.ogc", RichTextBoxStreamType.PlainText)
+        Catch ex As Exception
             mensaje6.Text = "No hay datos"
+        End Try
+        Try
+            mensaje7.LoadFile(user + "_nbatalla.ogc", RichTextBoxStreamType.PlainText)
+        Catch ex As Exception
             mensaje7.Text = "No hay datos"
         End Try
 
@@ -85,28 +101,32 @@ Partial Public Class notas
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Output mode creates or truncates the file. File number 1 is reused, so each file must be
         ' closed before the next open.
-        FileOpen(1, (user + "_nalianza.ogc"), OpenMode.Output)
-        Print(1, mensaje1.Text)
-        ' With no argument this closes every file opened through FileOpen.
-        FileClose()
-        FileOpen(1, (user + "_ncoords.ogc"), OpenMode.Output)
-        Print(1, mensaje2.Text)
-        FileClose()
-        FileOpen(1, (user + "_nescombros.ogc"), OpenMode.Output)
-        Print(1, mensaje3.Text)
-        FileClose()
-        FileOpen(1, (user + "_nespionaje.ogc"), OpenMode.Output)
-        Print(1, mensaje4.Text)
-        FileClose()
-        FileOpen(1, (user + "_natacantes.ogc"), OpenMode.Output)
-        Print(1, mensaje5.Text)
-        FileClose()
-        FileOpen(1, (user + "_notas.ogc"), OpenMode.Output)
-        Print(1, mensaje6.Text)
-        FileClose()
-        FileOpen(1, (user + "_nbatalla.ogc"), OpenMode.Output)
-        Print(1, mensaje7.Text)
-        FileClose()
+        Try
+            FileOpen(1, (user + "_nalianza.ogc"), OpenMode.Output)
+            Print(1, mensaje1.Text)
+            ' With no argument this closes every file opened through FileOpen.
+            FileClose()
+            FileOpen(1, (user + "_ncoords.ogc"), OpenMode.Output)
+            Print(1, mensaje2.Text)
+            FileClose()
+            FileOpen(1, (user + "_nescombros.ogc"), OpenMode.Output)
+            Print(1, mensaje3.Text)
+            FileClose()
+            FileOpen(1, (user + "_nespionaje.ogc"), OpenMode.Output)
+            Print(1, mensaje4.Text)
+            FileClose()
+            FileOpen(1, (user + "_natacantes.ogc"), OpenMode.Output)
+            Print(1, mensaje5.Text)
+            FileClose()
+            FileOpen(1, (user + "_notas.ogc"), OpenMode.Output)
+            Print(1, mensaje6.Text)
+            FileClose()
+            FileOpen(1, (user + "_nbatalla.ogc"), OpenMode.Output)
+            Print(1, mensaje7.Text)
+        Finally
+            ' Closes the last file, and also any file left open by a write that failed above.
+            FileClose()
+        End Try
 
         ' Close ends ShowDialog: a modal form is only hidden, so the instance and its text stay in
         ' memory. Hide would leave the main window disabled under Mono.

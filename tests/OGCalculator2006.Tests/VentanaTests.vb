@@ -139,11 +139,12 @@ Public Class VentanaTests
             Dim releidas As String = Nothing
             d.Ventanas.Enqueue(Sub(v)
                                    Dim n As OGCalculator2006.notas = CType(v, OGCalculator2006.notas)
-                                   releidas = n.mensaje1.Text & "|" & n.mensaje7.Text & "|" & n.mensaje5.Text
+                                   releidas = n.mensaje1.Text & "|" & n.mensaje7.Text & "|" & n.mensaje6.Text & "|" & n.mensaje5.Text
                                    n.Button1.PerformClick()
                                End Sub)
+            File.Delete(Principal.Usuario & "_notas.ogc")
             Principal.Pulsar(f.Button10)
-            Assert.Equal("alianza de prueba||" & vbLf & "Nombre Atacante: Zorg" & vbLf & "Planeta: Zeta" & vbLf & "Coordenadas: [1:2:3]", releidas)
+            Assert.Equal("alianza de prueba||No hay datos|No hay datos" & vbLf & "Nombre Atacante: Zorg" & vbLf & "Planeta: Zeta" & vbLf & "Coordenadas: [1:2:3]", releidas)
             Assert.Empty(d.Mensajes)
         End Using
         Assert.True(f.Enabled)
