@@ -277,7 +277,10 @@ Partial Public Class Form1
         Dim j1 As Integer = CInt(nivI2.Text)
         k2 = CInt(niv5.Text)
         ' When the end level is not above the start level, the loop body never runs and the totals
-        ' keep whatever they showed before.
+        ' show 0.
+        metaF2.Text = 0
+        cristaF2.Text = 0
+        deuteriF2.Text = 0
         For k1 = j1 + 1 To k2
             ' global2 must be set before calcular_niv_mas2 is called, because that method reads
             ' its level only from this field.
