@@ -256,9 +256,12 @@ Partial Public Class Form1
         Dim res As Decimal
         r = New System.IO.StreamReader("system\prod.ogc")
         ' The stored text is rounded to a whole number here, so fractional output such as 13.2
-        ' becomes 13.
-        d = r.ReadToEnd()
-        r.Close()
+        ' becomes 13. A text too large for an Integer throws, and the reader is closed anyway.
+        Try
+            d = r.ReadToEnd()
+        Finally
+            r.Close()
+        End Try
         If Idioma = 1 Then
             c = InputBox("Calcular número de horas (h) y Calcular cantidad (c)", "Elige una opción")
         Else : c = InputBox("Calculate in HOURS (h) or Calculate in AMOUNT (c)", "OGAME Calculator")
