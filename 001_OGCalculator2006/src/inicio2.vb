@@ -47,14 +47,15 @@ Public Class inicio2
         If tipo = 1 Then
             Try
                 cargar_user()
-                If pass = password.Text Then
-                    cargar_sesion()
-                Else
-                    fallo.Text = "Contraseña errónea"
-                End If
             Catch ex As Exception
                 fallo.Text = "Usuario No Existente"
+                Exit Sub
             End Try
+            If pass = password.Text Then
+                cargar_sesion()
+            Else
+                fallo.Text = "Contraseña errónea"
+            End If
         Else
             If tipo = 2 Then
                 nueva_sesion()
@@ -78,6 +79,7 @@ Public Class inicio2
         resp = req.GetResponse
         lector = New StreamReader(resp.GetResponseStream)
         texto = lector.ReadLine
+        lector.Close()
         'conecta con el servidor y da permiso a la aplicación para cargar ya toda la
         'información!!
     End Sub
@@ -95,10 +97,11 @@ Public Class inicio2
         texto = lector.ReadLine
         'cargar la información !!
         While IsNothing(texto) = False
-            version = leido + texto + vbCrLf
+            leido = leido + texto + vbCrLf
             texto = lector.ReadLine
         End While
         lector.Close()
+        version = leido
         'version ok
         'determinar si hay una nueva versión !!
         If version > version_actual Then

@@ -140,9 +140,10 @@ Public Class InicioTests
     <Theory>
     <InlineData("5", True)>
     <InlineData("4", False)>
+    <InlineData("5" & vbLf, True)>
     Public Sub ComprobacionDeVersion(ByVal numero As String, ByVal nueva As Boolean)
         Dim stubs As String = Path.GetFullPath("../../stubs")
-        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "calcserver" & numero)
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "calcserver" & numero.Trim())
         Directory.CreateDirectory(Path.Combine(carpeta, "conexion"))
         File.Copy(Path.Combine(stubs, "calcserver/server.py"), Path.Combine(carpeta, "server.py"), True)
         File.WriteAllText(Path.Combine(carpeta, "conexion/conectar.html"), "OK")
