@@ -63,7 +63,7 @@ L0:
                 segurity_icon.Hide()
                 TabControl1.Enabled = True
             Else
-                MsgBox("Contraseña errónea", 48, "Aviso")
+                MsgBox("Contraseña errónea", MsgBoxStyle.Exclamation, "Aviso")
 
             End If
         End If
@@ -430,7 +430,7 @@ L0:
             Process.Start(apppath & appname)
         Catch ex As Exception
 
-            MsgBox("Módulo no encontrado (OGCU2006.exe)" & vbLf & vbLf & "Es posible que la copia que estas utilizando este incompleta" & vbLf & vbLf & "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" & vbLf & vbLf & "Visita la página oficial (http://www.calculadora.example) para descargar una versión correcta", 16, "Atención")
+            MsgBox("Módulo no encontrado (OGCU2006.exe)" & vbLf & vbLf & "Es posible que la copia que estas utilizando este incompleta" & vbLf & vbLf & "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" & vbLf & vbLf & "Visita la página oficial (http://www.calculadora.example) para descargar una versión correcta", MsgBoxStyle.Critical, "Atención")
         End Try
 
     End Sub

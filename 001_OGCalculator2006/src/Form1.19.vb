@@ -7,9 +7,9 @@ Partial Public Class Form1
             If CheckBox4.Checked Then acumular2()
         Catch ex As Exception
             If Idioma = 1 Then
-                MsgBox("Debes introducir un dato válido" & Chr(10) & "No puedes introducir valores NO numéricos" & Chr(10) & "ni tampoco valores demasiado grandes", 48, "Atención")
+                MsgBox("Debes introducir un dato válido" & vbLf & "No puedes introducir valores NO numéricos" & vbLf & "ni tampoco valores demasiado grandes", MsgBoxStyle.Exclamation, "Atención")
             Else
-                MsgBox("You must introduce a valid value" & Chr(10) & "The value must be numerical" & Chr(10) & "and it can`t be so long", 48, "Atention")
+                MsgBox("You must introduce a valid value" & vbLf & "The value must be numerical" & vbLf & "and it can`t be so long", MsgBoxStyle.Exclamation, "Atention")
             End If
         End Try
     End Sub
@@ -69,9 +69,9 @@ Partial Public Class Form1
             lcompra2e.Items.Add(deuteri4.Text)
         Catch ex As Exception
             If Idioma = 1 Then
-                MsgBox("Se ha producido un error inesperado" & Chr(10) & "Ponte en contacto conmigo en: contacto@calculadora.example", 48, "Atención")
+                MsgBox("Se ha producido un error inesperado" & vbLf & "Ponte en contacto conmigo en: contacto@calculadora.example", MsgBoxStyle.Exclamation, "Atención")
             Else
-                MsgBox("Error Unknown !!" & Chr(10) & "Contact: contacto@calculadora.example", 48, "Atention")
+                MsgBox("Error Unknown !!" & vbLf & "Contact: contacto@calculadora.example", MsgBoxStyle.Exclamation, "Atention")
             End If
         End Try
     End Sub
@@ -99,9 +99,9 @@ Partial Public Class Form1
             valor = CInt(nphalanx.Text)
             If valor <= 0 Then
                 If Idioma = 1 Then
-                    MsgBox("El NIVEL debe ser MAYOR de CERO", 48, "Atención")
+                    MsgBox("El NIVEL debe ser MAYOR de CERO", MsgBoxStyle.Exclamation, "Atención")
                 Else
-                    MsgBox("The LEVEL must be > 0", 48, "Atention")
+                    MsgBox("The LEVEL must be > 0", MsgBoxStyle.Exclamation, "Atention")
                 End If
             Else
                 ' Range is level squared minus one, computed as a Double because ^ returns Double.
@@ -117,9 +117,9 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             If Idioma = 1 Then
-                MsgBox("Debes introducir un dato válido" & Chr(10) & "No puedes introducir valores NO numéricos" & Chr(10) & "ni tampoco valores demasiado grandes", 48, "Atención")
+                MsgBox("Debes introducir un dato válido" & vbLf & "No puedes introducir valores NO numéricos" & vbLf & "ni tampoco valores demasiado grandes", MsgBoxStyle.Exclamation, "Atención")
             Else
-                MsgBox("You must introduce a valid value" & Chr(10) & "The value must be numerical" & Chr(10) & "and it can`t be so long", 48, "Atention")
+                MsgBox("You must introduce a valid value" & vbLf & "The value must be numerical" & vbLf & "and it can`t be so long", MsgBoxStyle.Exclamation, "Atention")
             End If
         End Try
     End Sub
@@ -131,9 +131,9 @@ Partial Public Class Form1
             valor = CInt(nimpulso.Text)
             If valor <= 0 Then
                 If Idioma = 1 Then
-                    MsgBox("El NIVEL debe ser MAYOR de CERO", 48, "Atención")
+                    MsgBox("El NIVEL debe ser MAYOR de CERO", MsgBoxStyle.Exclamation, "Atención")
                 Else
-                    MsgBox("The LEVEL must be > 0", 48, "Atention")
+                    MsgBox("The LEVEL must be > 0", MsgBoxStyle.Exclamation, "Atention")
                 End If
             Else
                 ' Range is twice the level minus one, as an Integer. Level 5 gives 9 and level 1
@@ -143,9 +143,9 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             If Idioma = 1 Then
-                MsgBox("Debes introducir un dato válido" & Chr(10) & "No puedes introducir valores NO numéricos" & Chr(10) & "ni tampoco valores demasiado grandes", 48, "Atención")
+                MsgBox("Debes introducir un dato válido" & vbLf & "No puedes introducir valores NO numéricos" & vbLf & "ni tampoco valores demasiado grandes", MsgBoxStyle.Exclamation, "Atención")
             Else
-                MsgBox("You must introduce a valid value" & Chr(10) & "The value must be numerical" & Chr(10) & "and it can`t be so long", 48, "Atention")
+                MsgBox("You must introduce a valid value" & vbLf & "The value must be numerical" & vbLf & "and it can`t be so long", MsgBoxStyle.Exclamation, "Atention")
             End If
         End Try
     End Sub
@@ -156,17 +156,17 @@ Partial Public Class Form1
             nivel = CInt(TextBox5.Text)
         Catch ex As Exception
             If Idioma = 1 Then
-                MsgBox("Debes introducir un dato válido" & Chr(10) & "No puedes introducir valores NO numéricos" & Chr(10) & "ni tampoco valores demasiado grandes", 48, "Atención")
+                MsgBox("Debes introducir un dato válido" & vbLf & "No puedes introducir valores NO numéricos" & vbLf & "ni tampoco valores demasiado grandes", MsgBoxStyle.Exclamation, "Atención")
             Else
-                MsgBox("You must introduce a valid value" & Chr(10) & "The value must be numerical" & Chr(10) & "and it can`t be so long", 48, "Atention")
+                MsgBox("You must introduce a valid value" & vbLf & "The value must be numerical" & vbLf & "and it can`t be so long", MsgBoxStyle.Exclamation, "Atention")
             End If
             Exit Sub
         End Try
         If nivel < 0 Or nivel > 14 Then
             If Idioma = 1 Then
-                MsgBox("El Nivel del depositos NO puede ser menor de 0 o mayor de 14", 48, "Atención")
+                MsgBox("El Nivel del depositos NO puede ser menor de 0 o mayor de 14", MsgBoxStyle.Exclamation, "Atención")
             Else
-                MsgBox("The Storage level, must be between 1 and 14", 48, "Atention")
+                MsgBox("The Storage level, must be between 1 and 14", MsgBoxStyle.Exclamation, "Atention")
             End If
             Exit Sub
         End If
@@ -266,32 +266,32 @@ Partial Public Class Form1
                 Select Case valor
                     Case 0
                         mensaje.Text = ""
-                        ' LoadFile with stream type 1 (plain text) reads the file as plain text,
-                        ' not RTF. These relative paths resolve against the process's current
-                        ' directory, not App_Path.
-                        mensaje.LoadFile("system\tutoriales\historia\0000.ogc", 1)
+                        ' LoadFile with PlainText reads the file as plain text, not RTF. These
+                        ' relative paths resolve against the process's current directory, not
+                        ' App_Path.
+                        mensaje.LoadFile("system\tutoriales\historia\0000.ogc", RichTextBoxStreamType.PlainText)
                 End Select
 
             ElseIf cat = 2 Then
                 Select Case valor
                     Case 0
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0006.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0006.ogc", RichTextBoxStreamType.PlainText)
                     Case 1
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0005.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0005.ogc", RichTextBoxStreamType.PlainText)
                     Case 2
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0004.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0004.ogc", RichTextBoxStreamType.PlainText)
                     Case 3
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0003.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0003.ogc", RichTextBoxStreamType.PlainText)
                     Case 4
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0002.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0002.ogc", RichTextBoxStreamType.PlainText)
                     Case 5
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0001.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\Primeros_pasos\0001.ogc", RichTextBoxStreamType.PlainText)
                 End Select
 
             ElseIf cat = 3 Then
@@ -299,13 +299,13 @@ Partial Public Class Form1
                 Select Case valor
                     Case 0
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\defensa\0003.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\defensa\0003.ogc", RichTextBoxStreamType.PlainText)
                     Case 1
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\defensa\0002.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\defensa\0002.ogc", RichTextBoxStreamType.PlainText)
                     Case 2
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\defensa\0001.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\defensa\0001.ogc", RichTextBoxStreamType.PlainText)
                 End Select
 
             ElseIf cat = 4 Then
@@ -313,19 +313,19 @@ Partial Public Class Form1
                 Select Case valor
                     Case 0
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\flota\0003.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\flota\0003.ogc", RichTextBoxStreamType.PlainText)
                     Case 1
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\flota\0002.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\flota\0002.ogc", RichTextBoxStreamType.PlainText)
                     Case 2
                         mensaje.Text = ""
-                        mensaje.LoadFile("system\tutoriales\flota\0001.ogc", 1)
+                        mensaje.LoadFile("system\tutoriales\flota\0001.ogc", RichTextBoxStreamType.PlainText)
                 End Select
             End If
 
         Catch ex As Exception
             ' A missing or unreadable tutorial file lands here.
-            MsgBox("Error al cargar la información" + Chr(10) + Chr(10) + "Es posible que la copia que estas utilizando este incompleta" + Chr(10) + Chr(10) + "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" + Chr(10) + Chr(10) + "Visita la página oficial (http://calculadora.example) para descargar una versión correcta", 16, "Atención")
+            MsgBox("Error al cargar la información" + vbLf + vbLf + "Es posible que la copia que estas utilizando este incompleta" + vbLf + vbLf + "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" + vbLf + vbLf + "Visita la página oficial (http://calculadora.example) para descargar una versión correcta", MsgBoxStyle.Critical, "Atención")
         End Try
     End Sub
     Private Sub Label112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label112.Click
@@ -405,7 +405,7 @@ Partial Public Class Form1
         Try
             System.Diagnostics.Process.Start(ruta + proceso)
         Catch ex As Exception
-            MsgBox("Módulo no encontrado (OGCT2006.exe)" + Chr(10) + Chr(10) + "Es posible que la copia que estas utilizando este incompleta" + Chr(10) + Chr(10) + "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" + Chr(10) + Chr(10) + "Visita la página oficial (http://calculadora.example) para descargar una versión correcta", 16, "Atención")
+            MsgBox("Módulo no encontrado (OGCT2006.exe)" + vbLf + vbLf + "Es posible que la copia que estas utilizando este incompleta" + vbLf + vbLf + "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" + vbLf + vbLf + "Visita la página oficial (http://calculadora.example) para descargar una versión correcta", MsgBoxStyle.Critical, "Atención")
         End Try
     End Sub
 
@@ -578,7 +578,7 @@ Partial Public Class Form1
         Try
             System.Diagnostics.Process.Start(ruta + proceso)
         Catch ex As Exception
-            MsgBox("Módulo no encontrado (OGCH2006.exe)" + Chr(10) + Chr(10) + "Es posible que la copia que estas utilizando este incompleta" + Chr(10) + Chr(10) + "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" + Chr(10) + Chr(10) + "Visita la página oficial (http://calculadora.example) para descargar una versión correcta", 16, "Atención")
+            MsgBox("Módulo no encontrado (OGCH2006.exe)" + vbLf + vbLf + "Es posible que la copia que estas utilizando este incompleta" + vbLf + vbLf + "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" + vbLf + vbLf + "Visita la página oficial (http://calculadora.example) para descargar una versión correcta", MsgBoxStyle.Critical, "Atención")
         End Try
     End Sub
 
@@ -772,7 +772,7 @@ Partial Public Class Form1
             cargar_plantilla2()
             cargar_plantilla3()
         Catch ex As Exception
-            MsgBox("Error al cargar la información" + Chr(10) + Chr(10) + "Es posible que la copia que estas utilizando este incompleta" + Chr(10) + Chr(10) + "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" + Chr(10) + Chr(10) + "Visita la página oficial (http://calculadora.example) para descargar una versión correcta", 16, "Atención")
+            MsgBox("Error al cargar la información" + vbLf + vbLf + "Es posible que la copia que estas utilizando este incompleta" + vbLf + vbLf + "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" + vbLf + vbLf + "Visita la página oficial (http://calculadora.example) para descargar una versión correcta", MsgBoxStyle.Critical, "Atención")
         End Try
 
     End Sub

@@ -85,7 +85,7 @@ Partial Public Class Form1
             ' The name is appended directly, so App_Path() must end with a path separator.
             Start(principal & externo)
         Catch ex As Exception
-            MsgBox("Módulo no encontrado (OGCC2006.exe)" & vbLf & vbLf & "Es posible que la copia que estas utilizando este incompleta" & vbLf & vbLf & "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" & vbLf & vbLf & "Visita la página oficial (http://descargas.example) para descargar una versión correcta", 16, "Atención")
+            MsgBox("Módulo no encontrado (OGCC2006.exe)" & vbLf & vbLf & "Es posible que la copia que estas utilizando este incompleta" & vbLf & vbLf & "Si has descargado el programa en un archivo zip, asegurate de haber descomprimido todos los datos" & vbLf & vbLf & "Visita la página oficial (http://descargas.example) para descargar una versión correcta", MsgBoxStyle.Critical, "Atención")
         End Try
     End Sub
 

@@ -41,7 +41,7 @@ Public Class inicio2
         Try
             guardar_user()
         Catch ex As Exception
-            MsgBox("Error al guardar los datos", 16, "Atención")
+            MsgBox("Error al guardar los datos", MsgBoxStyle.Critical, "Atención")
             End
         End Try
         If tipo = 1 Then
@@ -124,7 +124,7 @@ Public Class inicio2
         estado2.Text = "Imposible conectar con el servidor"
         MsgBox("Esta versión de OGAME CALCULATOR requiere conexión a internet para un correcto funcionamiento" + vbLf + _
         "Comprueba que no haya ningún problema con tu conexión de lo contrario algunos servicios estarán deshabilitados", _
-        64, "Aviso de K.L.M. aka 'El Halcón'")
+        MsgBoxStyle.Information, "Aviso de K.L.M. aka 'El Halcón'")
     End Sub
     'Método que se realiza cuando se logra establecer la conexión
     Public Sub conectado()
@@ -275,7 +275,7 @@ Public Class inicio2
                     fallo.Text = "Error al guardar la información"
                 End Try
             Else
-                MsgBox("Confirmación errónea", 48, "Atención")
+                MsgBox("Confirmación errónea", MsgBoxStyle.Exclamation, "Atención")
             End If
         End Try
     End Sub
@@ -308,7 +308,7 @@ Public Class inicio2
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        MsgBox("Bienvenid@ a OGAME CALCULATOR 2006" + vbLf + "Todos los banners publicitarios que se cargan en esta aplicación, no dependen del programa sino de la página web de OGAME" + vbLf + vbLf + "Gracias por utilizar este programa", 64, "Aviso de K.L.M. aka 'El Halcón'")
+        MsgBox("Bienvenid@ a OGAME CALCULATOR 2006" + vbLf + "Todos los banners publicitarios que se cargan en esta aplicación, no dependen del programa sino de la página web de OGAME" + vbLf + vbLf + "Gracias por utilizar este programa", MsgBoxStyle.Information, "Aviso de K.L.M. aka 'El Halcón'")
     End Sub
 
     Private Sub estado_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles estado.DoubleClick
@@ -323,9 +323,9 @@ Public Class inicio2
                 + vbLf + vbLf + _
                 "Gracias a todos por participar" + _
                vbLf + vbLf + _
-               "PD: Me gustaría agradecer especialmente, a mis amigos por haber colaborado, incluso al zumbado de Korvath al que no guardo rencor aun siendo un Renegado XDD !!!. A Sable y a Druvin por sus ideas. A Lucinda por su apoyo incondicional y a Ernesto por enseñarme a jugar a OGAME !!" + vbLf + vbLf + "Gracias a todos", 64, "Aviso")
+               "PD: Me gustaría agradecer especialmente, a mis amigos por haber colaborado, incluso al zumbado de Korvath al que no guardo rencor aun siendo un Renegado XDD !!!. A Sable y a Druvin por sus ideas. A Lucinda por su apoyo incondicional y a Ernesto por enseñarme a jugar a OGAME !!" + vbLf + vbLf + "Gracias a todos", MsgBoxStyle.Information, "Aviso")
             Else
-                MsgBox("Código erróneo", 48, "Aviso")
+                MsgBox("Código erróneo", MsgBoxStyle.Exclamation, "Aviso")
             End If
         End If
     End Sub

@@ -278,7 +278,7 @@ Partial Public Class notas
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' Empty fields still add an entry. The text only reaches disk when Button3 saves it.
-        mensaje5.Text = mensaje5.Text + Chr(10) + "Nombre Atacante: " + nom.Text + Chr(10) + "Planeta: " + planet.Text + Chr(10) + "Coordenadas: " + coords.Text + Chr(10)
+        mensaje5.Text = mensaje5.Text + vbLf + "Nombre Atacante: " + nom.Text + vbLf + "Planeta: " + planet.Text + vbLf + "Coordenadas: " + coords.Text + vbLf
     End Sub
 
     ''' <summary>
