@@ -258,15 +258,13 @@ Partial Public Class Form1
         ' calc_avanzado1.
         Dim inicial As Integer = nivI1.Text
         final = nivF1.Text
-        Dim zx As Integer = inicial + 1
-        Dim zy As Integer = final
         ' Sums levels inicial+1 through final. The start level counts as already built and is not
         ' paid again. For example, robot factory from 1 to 3 adds 800 + 1600 = 2400 metal. When
         ' final is not above inicial, the loop never runs and the total boxes show 0.
         metaF1.Text = 0
         cristaF1.Text = 0
         deuteriF1.Text = 0
-        For contador = zx To zy
+        For contador = inicial + 1 To final
             ' global1 carries the level into calcular_niv_mas, which answers through m5, c5 and
             ' d5. Set it before the call and read the results only after.
             global1 = contador

@@ -209,8 +209,6 @@ Partial Public Class Form1
 
         End If
 
-        Dim ua, ub As Integer
-
     End Sub
 
     Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
@@ -273,27 +271,27 @@ Partial Public Class Form1
         ' The accumulators are locals, so each run starts from 0. An Integer accumulator overflows
         ' before a single level does: for base crystal 400000 the running sum exceeds the limit
         ' after level 13 (400000 * 8191).
-        Dim ac1, ac2, ac3, k1, k2 As Integer
-        Dim j1 As Integer = CInt(nivI2.Text)
-        k2 = CInt(niv5.Text)
+        Dim pro1, pro2, pro3, contador, final As Integer
+        Dim inicial As Integer = CInt(nivI2.Text)
+        final = CInt(niv5.Text)
         ' When the end level is not above the start level, the loop body never runs and the totals
         ' show 0.
         metaF2.Text = 0
         cristaF2.Text = 0
         deuteriF2.Text = 0
-        For k1 = j1 + 1 To k2
+        For contador = inicial + 1 To final
             ' global2 must be set before calcular_niv_mas2 is called, because that method reads
             ' its level only from this field.
-            global2 = k1
+            global2 = contador
             calcular_niv_mas2()
-            ac1 = ac1 + m55
-            ac2 = ac2 + c55
-            ac3 = ac3 + d55
+            pro1 = pro1 + m55
+            pro2 = pro2 + c55
+            pro3 = pro3 + d55
             ' The totals are written on every pass rather than after the loop. If an overflow is
             ' thrown partway through, the sums up to the last completed level stay on screen.
-            metaF2.Text = ac1
-            cristaF2.Text = ac2
-            deuteriF2.Text = ac3
+            metaF2.Text = pro1
+            cristaF2.Text = pro2
+            deuteriF2.Text = pro3
         Next
     End Sub
 
@@ -303,25 +301,22 @@ Partial Public Class Form1
     ''' from the text boxes on every call, so changing them between levels changes the result.
     ''' </summary>
     Sub calcular_niv_mas2()
-        Dim tempo1, tempo2, tempo3, tempo4, tempo5, contador As Integer
+        Dim metalg, cristalg, deuteriog, contador As Integer
         ' CInt accepts fractional text and rounds it instead of failing, so "2.5" becomes 2.
         ' Parsing also follows the current culture's number format.
-        Dim tempo6 As Integer = CInt(meta7.Text)
-        tempo2 = CInt(crista7.Text)
-        tempo3 = CInt(deuteri7.Text)
-        tempo1 = tempo6
-        tempo4 = tempo2
-        tempo5 = tempo3
+        metalg = CInt(meta7.Text)
+        cristalg = CInt(crista7.Text)
+        deuteriog = CInt(deuteri7.Text)
         ' For level 1, zero or a negative level, the range 1 To global2 - 1 is empty and no
         ' doubling happens.
         For contador = 1 To global2 - 1
-            tempo1 = tempo1 * 2
-            tempo4 = tempo4 * 2
-            tempo5 = tempo5 * 2
+            metalg = metalg * 2
+            cristalg = cristalg * 2
+            deuteriog = deuteriog * 2
         Next
-        m55 = tempo1
-        c55 = tempo4
-        d55 = tempo5
+        m55 = metalg
+        c55 = cristalg
+        d55 = deuteriog
         ' Only level 0 is forced to zero cost. Negative levels fall through with the base cost
         ' unchanged.
         If global2 = 0 Then

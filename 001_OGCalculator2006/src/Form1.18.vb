@@ -9,8 +9,8 @@ Partial Public Class Form1
     ''' branches.
     ''' </summary>
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
-        Dim ia As Integer
-        ia = ListBox2.SelectedIndex
+        Dim seleccion As Integer
+        seleccion = ListBox2.SelectedIndex
         ' Quantity and line results go back to 0 before the new unit cost is loaded, so a result
         ' worked out for the previous ship is never shown next to the new ship's prices.
         niv4.Text = 0
@@ -23,7 +23,7 @@ Partial Public Class Form1
         If Idioma = 1 Then 'auxiliar 0 cuando cambio
             ' With no selection (SelectedIndex = -1) no Case matches. The description and unit
             ' costs then keep their previous values while the quantity and results stay at 0.
-            Select Case ia
+            Select Case seleccion
                 Case 0
                     ayuda_naves.Text = "Las naves pequeñas de carga son aproximadamente del mismo tamaño que los cazadores, pero estas prescinden de armas y motores mas eficientes para obtener más espacio para la carga. La nave pequeña de carga tiene una capacidad de 5000 unidades de recursos. Las naves pequeñas de carga normalmente son escoltadas por otras naves, ya que su poder de fuego es reducido"
                     ' Unit costs are stored as text because calcular3 reads them back with CInt
@@ -98,7 +98,7 @@ Partial Public Class Form1
         Else
             ' English descriptions. The costs here must be kept identical to the Spanish branch
             ' for the same index, or the result would depend on the language chosen.
-            Select Case ia
+            Select Case seleccion
                 Case 0
                     ayuda_naves.Text = "The small cargo ships are approximately as big as fighters, but they are doing without efficient engines and aircraft armaments to manage more room for their cargo space. The small cargo ship is in charge of a loading capacity of 5'000 resource units. The large transport ship transports the fivefold material. Simultaneous the armour, shields and engines were improved. In cause of their low fire power cargo ships are mostly escorted by other ships"
                     meta5.Text = "2000"
@@ -166,8 +166,6 @@ Partial Public Class Form1
                     deuteri5.Text = "1000000"
             End Select
         End If
-        Dim ua As Integer
-        Dim ub As Integer
 
     End Sub
     ''' <summary>
@@ -332,8 +330,8 @@ Partial Public Class Form1
     ''' ListBox3 must match the Case order in both branches.
     ''' </summary>
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
-        Dim ia As Integer
-        ia = ListBox3.SelectedIndex
+        Dim seleccion As Integer
+        seleccion = ListBox3.SelectedIndex
         ' The quantity and the defence results are reset before the new prices are loaded, so a
         ' result from the previous defence is not left beside the new costs.
         niv3.Text = 0
@@ -343,7 +341,7 @@ Partial Public Class Form1
         ' As with ships, Idioma = 1 gives the Spanish text. The unit costs for each index are
         ' repeated unchanged in the English branch below.
         If Idioma = 1 Then 'auxiliar 0 cuando cambio
-            Select Case ia
+            Select Case seleccion
                 Case 0
                     ayuda_def.Text = "El Lanzamisiles es un sistema de defensa barato y sencillo. El lanzamisiles no requiere de una investigación especial, ya que es solo una forma más avanzada de las armas balísticas convencionales. Es conveniente usar los lanzamisiles contra escuadrones pequeños debido a su bajo coste de producción, pero este sistema de defensa va perdiendo importancia con el paso del tiempo. Posteriormente solo son utilizados como blancos para proteger sistemas de defensa más avanzados"
                     meta3.Text = "2000"
@@ -400,7 +398,7 @@ Partial Public Class Form1
         Else
             ' English defence descriptions. Keep each index's three costs identical to the Spanish
             ' branch above.
-            Select Case ia
+            Select Case seleccion
                 Case 0
                     ayuda_def.Text = "The missile launcher is a simple but priceless defence system. It becomes quite effective in numbers and can be built without specific research because it is a simple ballistic weapon. The low production cost make it suitable against small fleets, but continues to loose impact once bigger defence systems become available. In later developments it gets used only as butts, combatwise."
                     meta3.Text = "2000"
@@ -453,8 +451,6 @@ Partial Public Class Form1
                     deuteri3.Text = "10000"
             End Select
         End If
-        Dim ua As Integer
-        Dim ub As Integer
     End Sub
 
 End Class

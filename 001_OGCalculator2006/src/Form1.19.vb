@@ -38,7 +38,6 @@ Partial Public Class Form1
             Dim metal As Integer
             Dim cristal As Integer
             Dim deuterio As Integer
-            Dim nive As Integer
             Dim metalt As Integer
             Dim cristalt As Integer
             Dim deuteriot As Integer
@@ -56,9 +55,9 @@ Partial Public Class Form1
             ' The defence is looked up before any total is written, so with no selection the
             ' totals stay as they were.
             Dim defensa As Object = ListBox3.Items(ListBox3.SelectedIndex)
-            ac4.Text = Fix(metalt)
-            ac5.Text = Fix(cristalt)
-            ac6.Text = Fix(deuteriot)
+            ac4.Text = metalt
+            ac5.Text = cristalt
+            ac6.Text = deuteriot
             ' A row holds the item name, "x" plus the level, then the metal, crystal and deuterium
             ' costs as text. Button13 parses those stored strings back, so it subtracts exactly
             ' what was added here.
@@ -445,7 +444,6 @@ Partial Public Class Form1
         Dim metal As Integer
         Dim cristal As Integer
         Dim deuterio As Integer
-        Dim nive As Integer
         Dim ind As Integer
         Dim metalt As Integer
         Dim cristalt As Integer
@@ -460,9 +458,9 @@ Partial Public Class Form1
         metalt = recm - metal
         cristalt = recc - cristal
         deuteriot = recd - deuterio
-        ac4.Text = Fix(metalt)
-        ac5.Text = Fix(cristalt)
-        ac6.Text = Fix(deuteriot)
+        ac4.Text = metalt
+        ac5.Text = cristalt
+        ac6.Text = deuteriot
         lcompra2a.Items.RemoveAt(ind)
         lcompra2b.Items.RemoveAt(ind)
         lcompra2c.Items.RemoveAt(ind)
@@ -497,7 +495,6 @@ Partial Public Class Form1
         Dim metal As Integer
         Dim cristal As Integer
         Dim deuterio As Integer
-        Dim nive As Integer
         Dim ind As Integer
         Dim metalt As Integer
         Dim cristalt As Integer
@@ -512,9 +509,9 @@ Partial Public Class Form1
         metalt = recm - metal
         cristalt = recc - cristal
         deuteriot = recd - deuterio
-        ac1.Text = Fix(metalt)
-        ac2.Text = Fix(cristalt)
-        ac3.Text = Fix(deuteriot)
+        ac1.Text = metalt
+        ac2.Text = cristalt
+        ac3.Text = deuteriot
         lcompra1a.Items.RemoveAt(ind)
         lcompra1b.Items.RemoveAt(ind)
         lcompra1c.Items.RemoveAt(ind)
