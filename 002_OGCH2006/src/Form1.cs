@@ -20,13 +20,7 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				if (this._web1 != null)
-				{
-				}
 				this._web1 = value;
-				if (this._web1 != null)
-				{
-				}
 			}
 		}
 		
@@ -40,13 +34,7 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				if (this._PictureBox1 != null)
-				{
-				}
 				this._PictureBox1 = value;
-				if (this._PictureBox1 != null)
-				{
-				}
 			}
 		}
 		
@@ -63,18 +51,14 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler obj1;
-				EventHandler obj2;
 				if (this._Button1 != null)
 				{
-					obj1 = new System.EventHandler(this.Button1_Click);
-					this._Button1.Click -= obj1;
+					this._Button1.Click -= new System.EventHandler(this.Button1_Click);
 				}
 				this._Button1 = value;
 				if (this._Button1 != null)
 				{
-					obj2 = new System.EventHandler(this.Button1_Click);
-					this._Button1.Click += obj2;
+					this._Button1.Click += new System.EventHandler(this.Button1_Click);
 				}
 			}
 		}
@@ -89,18 +73,14 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler obj1;
-				EventHandler obj2;
 				if (this._Button2 != null)
 				{
-					obj1 = new System.EventHandler(this.Button2_Click);
-					this._Button2.Click -= obj1;
+					this._Button2.Click -= new System.EventHandler(this.Button2_Click);
 				}
 				this._Button2 = value;
 				if (this._Button2 != null)
 				{
-					obj2 = new System.EventHandler(this.Button2_Click);
-					this._Button2.Click += obj2;
+					this._Button2.Click += new System.EventHandler(this.Button2_Click);
 				}
 			}
 		}
@@ -115,18 +95,14 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler obj1;
-				EventHandler obj2;
 				if (this._Button3 != null)
 				{
-					obj1 = new System.EventHandler(this.Button3_Click);
-					this._Button3.Click -= obj1;
+					this._Button3.Click -= new System.EventHandler(this.Button3_Click);
 				}
 				this._Button3 = value;
 				if (this._Button3 != null)
 				{
-					obj2 = new System.EventHandler(this.Button3_Click);
-					this._Button3.Click += obj2;
+					this._Button3.Click += new System.EventHandler(this.Button3_Click);
 				}
 			}
 		}
@@ -141,13 +117,7 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				if (this._Panel1 != null)
-				{
-				}
 				this._Panel1 = value;
-				if (this._Panel1 != null)
-				{
-				}
 			}
 		}
 		
@@ -161,13 +131,7 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				if (this._Panel2 != null)
-				{
-				}
 				this._Panel2 = value;
-				if (this._Panel2 != null)
-				{
-				}
 			}
 		}
 		
@@ -181,18 +145,14 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler obj1;
-				EventHandler obj2;
 				if (this._Button4 != null)
 				{
-					obj1 = new System.EventHandler(this.Button4_Click);
-					this._Button4.Click -= obj1;
+					this._Button4.Click -= new System.EventHandler(this.Button4_Click);
 				}
 				this._Button4 = value;
 				if (this._Button4 != null)
 				{
-					obj2 = new System.EventHandler(this.Button4_Click);
-					this._Button4.Click += obj2;
+					this._Button4.Click += new System.EventHandler(this.Button4_Click);
 				}
 			}
 		}
@@ -207,18 +167,14 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler obj1;
-				EventHandler obj2;
 				if (this._Button5 != null)
 				{
-					obj1 = new System.EventHandler(this.Button5_Click);
-					this._Button5.Click -= obj1;
+					this._Button5.Click -= new System.EventHandler(this.Button5_Click);
 				}
 				this._Button5 = value;
 				if (this._Button5 != null)
 				{
-					obj2 = new System.EventHandler(this.Button5_Click);
-					this._Button5.Click += obj2;
+					this._Button5.Click += new System.EventHandler(this.Button5_Click);
 				}
 			}
 		}
@@ -233,13 +189,7 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				if (this._Panel3 != null)
-				{
-				}
 				this._Panel3 = value;
-				if (this._Panel3 != null)
-				{
-				}
 			}
 		}
 		private string dirayuda;
@@ -260,18 +210,14 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler obj1;
-				EventHandler obj2;
 				if (this._Button6 != null)
 				{
-					obj1 = new System.EventHandler(this.Button6_Click);
-					this._Button6.Click -= obj1;
+					this._Button6.Click -= new System.EventHandler(this.Button6_Click);
 				}
 				this._Button6 = value;
 				if (this._Button6 != null)
 				{
-					obj2 = new System.EventHandler(this.Button6_Click);
-					this._Button6.Click += obj2;
+					this._Button6.Click += new System.EventHandler(this.Button6_Click);
 				}
 			}
 		}
@@ -286,18 +232,14 @@ namespace OGCH2006
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler obj1;
-				EventHandler obj2;
 				if (this._Button7 != null)
 				{
-					obj1 = new System.EventHandler(this.Button7_Click);
-					this._Button7.Click -= obj1;
+					this._Button7.Click -= new System.EventHandler(this.Button7_Click);
 				}
 				this._Button7 = value;
 				if (this._Button7 != null)
 				{
-					obj2 = new System.EventHandler(this.Button7_Click);
-					this._Button7.Click += obj2;
+					this._Button7.Click += new System.EventHandler(this.Button7_Click);
 				}
 			}
 		}
@@ -561,7 +503,7 @@ namespace OGCH2006
 				// Only an empty marker file is treated as "calculator not running"; any content at
 				// all, even whitespace or a newline, passes this check. The comparison is ordinal
 				// and case-sensitive.
-				if (Microsoft.VisualBasic.CompilerServices.StringType.StrCmp(user, "", false) == 0)
+				if (user == "")
 				{
 					Microsoft.VisualBasic.Interaction.MsgBox("OGAME CALCULATOR 2006, no esta ejecutandose", Microsoft.VisualBasic.MsgBoxStyle.Critical, "Atención");
 					// Ending here skips Close only in the sense that the reader is already closed;
@@ -569,14 +511,12 @@ namespace OGCH2006
 					Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
 				}
 			}
-			catch (System.Exception excep)
+			catch (System.Exception)
 			{
-				Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(excep);
 				Microsoft.VisualBasic.Interaction.MsgBox("OGAME CALCULATOR 2006, no esta ejecutandose", Microsoft.VisualBasic.MsgBoxStyle.Critical, "Atención");
-				// EndApp terminates the process at once, so ClearProjectError below and the
-				// navigation after the try block are reached only when the marker check passed.
+				// EndApp terminates the process at once, so the navigation after the try block is
+				// reached only when the marker check passed.
 				Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
-				Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 			}
 			// Navigate takes its optional COM arguments by reference, so each one is passed as
 			// Missing.Value in a local variable. A literal or null cannot be used, and these

@@ -126,10 +126,7 @@ namespace OGCU2006
 		internal virtual PictureBox PictureBox1 {
 			get { return _PictureBox1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_PictureBox1 != null)) {}
-				_PictureBox1 = value;
-				if ((_PictureBox1 != null)) {}
-			}
+			set { _PictureBox1 = value; }
 		}
 
 		/// <summary>
@@ -140,9 +137,9 @@ namespace OGCU2006
 		internal virtual Button Button1 {
 			get { return _Button1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Button1 != null)) {_Button1.Click -= new System.EventHandler(Button1_Click);}
+			set { if (_Button1 != null) {_Button1.Click -= new System.EventHandler(Button1_Click);}
 				_Button1 = value;
-				if ((_Button1 != null)) {_Button1.Click += new System.EventHandler(Button1_Click);}
+				if (_Button1 != null) {_Button1.Click += new System.EventHandler(Button1_Click);}
 			}
 		}
 
@@ -150,153 +147,138 @@ namespace OGCU2006
 		internal virtual AxSHDocVw.AxWebBrowser web1 {
 			get { return _web1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_web1 != null)) {}
-				_web1 = value;
-				if ((_web1 != null)) {}
-			}
+			set { _web1 = value; }
 		}
 
 		internal virtual Panel Panel1 {
 			get { return _Panel1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Panel1 != null)) {}
-				_Panel1 = value;
-				if ((_Panel1 != null)) {}
-			}
+			set { _Panel1 = value; }
 		}
 
 		internal virtual Panel Panel2 {
 			get { return _Panel2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Panel2 != null)) {}
-				_Panel2 = value;
-				if ((_Panel2 != null)) {}
-			}
+			set { _Panel2 = value; }
 		}
 
 		internal virtual Panel Panel3 {
 			get { return _Panel3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Panel3 != null)) {}
-				_Panel3 = value;
-				if ((_Panel3 != null)) {}
-			}
+			set { _Panel3 = value; }
 		}
 
 		internal virtual AxSHDocVw.AxWebBrowser web {
 			get { return _web; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_web != null)) {}
-				_web = value;
-				if ((_web != null)) {}
-			}
+			set { _web = value; }
 		}
 
 		internal virtual Button Button4 {
 			get { return _Button4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Button4 != null)) {_Button4.Click -= new System.EventHandler(Button4_Click);}
+			set { if (_Button4 != null) {_Button4.Click -= new System.EventHandler(Button4_Click);}
 				_Button4 = value;
-				if ((_Button4 != null)) {_Button4.Click += new System.EventHandler(Button4_Click);}
+				if (_Button4 != null) {_Button4.Click += new System.EventHandler(Button4_Click);}
 			}
 		}
 
 		internal virtual Button Button5 {
 			get { return _Button5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Button5 != null)) {_Button5.Click -= new System.EventHandler(Button5_Click);}
+			set { if (_Button5 != null) {_Button5.Click -= new System.EventHandler(Button5_Click);}
 				_Button5 = value;
-				if ((_Button5 != null)) {_Button5.Click += new System.EventHandler(Button5_Click);}
+				if (_Button5 != null) {_Button5.Click += new System.EventHandler(Button5_Click);}
 			}
 		}
 
 		internal virtual Label Label1 {
 			get { return _Label1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Label1 != null)) {_Label1.Click -= new System.EventHandler(Label1_Click);}
+			set { if (_Label1 != null) {_Label1.Click -= new System.EventHandler(Label1_Click);}
 				_Label1 = value;
-				if ((_Label1 != null)) {_Label1.Click += new System.EventHandler(Label1_Click);}
+				if (_Label1 != null) {_Label1.Click += new System.EventHandler(Label1_Click);}
 			}
 		}
 
 		internal virtual RadioButton RadioButton1 {
 			get { return _RadioButton1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_RadioButton1 != null)) {_RadioButton1.CheckedChanged -= new System.EventHandler(RadioButton1_CheckedChanged);}
+			set { if (_RadioButton1 != null) {_RadioButton1.CheckedChanged -= new System.EventHandler(RadioButton1_CheckedChanged);}
 				_RadioButton1 = value;
-				if ((_RadioButton1 != null)) {_RadioButton1.CheckedChanged += new System.EventHandler(RadioButton1_CheckedChanged);}
+				if (_RadioButton1 != null) {_RadioButton1.CheckedChanged += new System.EventHandler(RadioButton1_CheckedChanged);}
 			}
 		}
 
 		internal virtual RadioButton RadioButton2 {
 			get { return _RadioButton2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_RadioButton2 != null)) {_RadioButton2.CheckedChanged -= new System.EventHandler(RadioButton2_CheckedChanged);}
+			set { if (_RadioButton2 != null) {_RadioButton2.CheckedChanged -= new System.EventHandler(RadioButton2_CheckedChanged);}
 				_RadioButton2 = value;
-				if ((_RadioButton2 != null)) {_RadioButton2.CheckedChanged += new System.EventHandler(RadioButton2_CheckedChanged);}
+				if (_RadioButton2 != null) {_RadioButton2.CheckedChanged += new System.EventHandler(RadioButton2_CheckedChanged);}
 			}
 		}
 
 		internal virtual RadioButton RadioButton3 {
 			get { return _RadioButton3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_RadioButton3 != null)) {_RadioButton3.CheckedChanged -= new System.EventHandler(RadioButton3_CheckedChanged);}
+			set { if (_RadioButton3 != null) {_RadioButton3.CheckedChanged -= new System.EventHandler(RadioButton3_CheckedChanged);}
 				_RadioButton3 = value;
-				if ((_RadioButton3 != null)) {_RadioButton3.CheckedChanged += new System.EventHandler(RadioButton3_CheckedChanged);}
+				if (_RadioButton3 != null) {_RadioButton3.CheckedChanged += new System.EventHandler(RadioButton3_CheckedChanged);}
 			}
 		}
 
 		internal virtual RadioButton RadioButton4 {
 			get { return _RadioButton4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_RadioButton4 != null)) {_RadioButton4.CheckedChanged -= new System.EventHandler(RadioButton4_CheckedChanged);}
+			set { if (_RadioButton4 != null) {_RadioButton4.CheckedChanged -= new System.EventHandler(RadioButton4_CheckedChanged);}
 				_RadioButton4 = value;
-				if ((_RadioButton4 != null)) {_RadioButton4.CheckedChanged += new System.EventHandler(RadioButton4_CheckedChanged);}
+				if (_RadioButton4 != null) {_RadioButton4.CheckedChanged += new System.EventHandler(RadioButton4_CheckedChanged);}
 			}
 		}
 
 		internal virtual RadioButton RadioButton5 {
 			get { return _RadioButton5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_RadioButton5 != null)) {_RadioButton5.CheckedChanged -= new System.EventHandler(RadioButton5_CheckedChanged);}
+			set { if (_RadioButton5 != null) {_RadioButton5.CheckedChanged -= new System.EventHandler(RadioButton5_CheckedChanged);}
 				_RadioButton5 = value;
-				if ((_RadioButton5 != null)) {_RadioButton5.CheckedChanged += new System.EventHandler(RadioButton5_CheckedChanged);}
+				if (_RadioButton5 != null) {_RadioButton5.CheckedChanged += new System.EventHandler(RadioButton5_CheckedChanged);}
 			}
 		}
 
 		internal virtual RadioButton RadioButton6 {
 			get { return _RadioButton6; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_RadioButton6 != null)) {_RadioButton6.CheckedChanged -= new System.EventHandler(RadioButton6_CheckedChanged);}
+			set { if (_RadioButton6 != null) {_RadioButton6.CheckedChanged -= new System.EventHandler(RadioButton6_CheckedChanged);}
 				_RadioButton6 = value;
-				if ((_RadioButton6 != null)) {_RadioButton6.CheckedChanged += new System.EventHandler(RadioButton6_CheckedChanged);}
+				if (_RadioButton6 != null) {_RadioButton6.CheckedChanged += new System.EventHandler(RadioButton6_CheckedChanged);}
 			}
 		}
 
 		internal virtual Label Label2 {
 			get { return _Label2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Label2 != null)) {_Label2.Click -= new System.EventHandler(Label2_Click);}
+			set { if (_Label2 != null) {_Label2.Click -= new System.EventHandler(Label2_Click);}
 				_Label2 = value;
-				if ((_Label2 != null)) {_Label2.Click += new System.EventHandler(Label2_Click);}
+				if (_Label2 != null) {_Label2.Click += new System.EventHandler(Label2_Click);}
 			}
 		}
 
 		internal virtual RadioButton RadioButton7 {
 			get { return _RadioButton7; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_RadioButton7 != null)) {_RadioButton7.CheckedChanged -= new System.EventHandler(RadioButton7_CheckedChanged);}
+			set { if (_RadioButton7 != null) {_RadioButton7.CheckedChanged -= new System.EventHandler(RadioButton7_CheckedChanged);}
 				_RadioButton7 = value;
-				if ((_RadioButton7 != null)) {_RadioButton7.CheckedChanged += new System.EventHandler(RadioButton7_CheckedChanged);}
+				if (_RadioButton7 != null) {_RadioButton7.CheckedChanged += new System.EventHandler(RadioButton7_CheckedChanged);}
 			}
 		}
 
 		internal virtual Button Button2 {
 			get { return _Button2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Button2 != null)) {_Button2.Click -= new System.EventHandler(Button2_Click);}
+			set { if (_Button2 != null) {_Button2.Click -= new System.EventHandler(Button2_Click);}
 				_Button2 = value;
-				if ((_Button2 != null)) {_Button2.Click += new System.EventHandler(Button2_Click);}
+				if (_Button2 != null) {_Button2.Click += new System.EventHandler(Button2_Click);}
 			}
 		}
 
@@ -304,18 +286,15 @@ namespace OGCU2006
 		internal virtual ToolTip ToolTip1 {
 			get { return _ToolTip1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_ToolTip1 != null)) {}
-				_ToolTip1 = value;
-				if ((_ToolTip1 != null)) {}
-			}
+			set { _ToolTip1 = value; }
 		}
 
 		internal virtual Button Button3 {
 			get { return _Button3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
-			set { if ((_Button3 != null)) {_Button3.Click -= new System.EventHandler(Button3_Click);}
+			set { if (_Button3 != null) {_Button3.Click -= new System.EventHandler(Button3_Click);}
 				_Button3 = value;
-				if ((_Button3 != null)) {_Button3.Click += new System.EventHandler(Button3_Click);}
+				if (_Button3 != null) {_Button3.Click += new System.EventHandler(Button3_Click);}
 			}
 		}
 
@@ -625,7 +604,7 @@ namespace OGCU2006
 				var reader = new System.IO.StreamReader("actual.ogc");
 				user = reader.ReadToEnd();
 				reader.Close();
-				if ((user == "")) {
+				if (user == "") {
 					Microsoft.VisualBasic.Interaction.MsgBox(
 						"OGAME CALCULATOR 2006, no esta ejecutandose", Microsoft.VisualBasic.MsgBoxStyle.Critical,
 						"Atención");
@@ -633,14 +612,11 @@ namespace OGCU2006
 					// this case.
 					Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
 				}
-			} catch (Exception ex) {
-				Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
-				var x = ex;
+			} catch (Exception) {
 				Microsoft.VisualBasic.Interaction.MsgBox(
 					"OGAME CALCULATOR 2006, no esta ejecutandose", Microsoft.VisualBasic.MsgBoxStyle.Critical,
 					"Atención");
 				Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
-				Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 			}
 			// The start page is loaded only after the check above has passed.
 			web.Navigate(dir_inicio);
@@ -697,15 +673,13 @@ namespace OGCU2006
 					// The path is used exactly as read, including any trailing characters that
 					// ReadToEnd keeps from the file.
 					Process.Start(pexterno1);
-				} catch (Exception ex) {
-					Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
-					var e = ex;
+				} catch (Exception) {
 					pexterno1 = Microsoft.VisualBasic.Interaction.InputBox(
 						"Programa, no encontrado en la dirección por defecto. Introduce la dirección del archivo \'CalculOGametro.exe\'",
 						"Programa No encontrado", "C:\\Archivos de programa\\CalculOGametro\\CalculOGametro.exe", -1, -1);
 					// InputBox returns an empty string when the user cancels, so empty input is
 					// treated as cancellation. Nothing is written to the file in that case.
-					if ((pexterno1 == "")) {
+					if (pexterno1 == "") {
 						Microsoft.VisualBasic.Interaction.MsgBox("Acción cancelada", Microsoft.VisualBasic.MsgBoxStyle.Information,
 							"Aviso");
 					} else {
@@ -713,15 +687,12 @@ namespace OGCU2006
 						Microsoft.VisualBasic.Interaction.MsgBox("Dirección actualizada con éxito",
 							Microsoft.VisualBasic.MsgBoxStyle.Information, "Aviso");
 					}
-					Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 				}
-			} catch (Exception ex) {
-				Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
-				var ex2 = ex;
+			} catch (Exception) {
 				pexterno1 = Microsoft.VisualBasic.Interaction.InputBox(
 					"Programa, no encontrado en la dirección por defecto. Introduce la dirección del archivo \'CalculOGametro.exe\'",
 					"Programa No encontrado", "C:\\Archivos de programa\\CalculOGametro\\CalculOGametro.exe", -1, -1);
-				if ((pexterno1 == "")) {
+				if (pexterno1 == "") {
 					Microsoft.VisualBasic.Interaction.MsgBox("Acción cancelada", Microsoft.VisualBasic.MsgBoxStyle.Information,
 						"Aviso");
 				} else {
@@ -729,7 +700,6 @@ namespace OGCU2006
 					Microsoft.VisualBasic.Interaction.MsgBox("Dirección actualizada con éxito",
 						Microsoft.VisualBasic.MsgBoxStyle.Information, "Aviso");
 				}
-				Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 			}
 		}
 
@@ -752,12 +722,10 @@ namespace OGCU2006
 		/// </summary>
 		public void guardar_dir_calculogametro()
 		{
-			unchecked {
-				// File number 1 is fixed. The -1 arguments select the default access, share and
-				// record length.
-				Microsoft.VisualBasic.FileSystem.FileOpen(1, "externo1.ogc", Microsoft.VisualBasic.OpenMode.Output,
-					(Microsoft.VisualBasic.OpenAccess)(-1), (Microsoft.VisualBasic.OpenShare)(-1), -1);
-			}
+			// File number 1 is fixed. Access and share are the defaults, and -1 keeps the default
+			// record length.
+			Microsoft.VisualBasic.FileSystem.FileOpen(1, "externo1.ogc", Microsoft.VisualBasic.OpenMode.Output,
+				Microsoft.VisualBasic.OpenAccess.Default, Microsoft.VisualBasic.OpenShare.Default, -1);
 			Microsoft.VisualBasic.FileSystem.Print(1, pexterno1);
 
 			// FileClose with no arguments closes every file opened through the VisualBasic
@@ -777,15 +745,13 @@ namespace OGCU2006
 				cargar_dir_externo2();
 				try {
 					Process.Start(pexterno2);
-				} catch (Exception ex) {
-					Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
-					var e = ex;
+				} catch (Exception) {
 					pexterno2 = Microsoft.VisualBasic.Interaction.InputBox(
 						"Programa, no encontrado en la dirección por defecto. Introduce la dirección del archivo.",
 						"Programa No encontrado", "C:\\Archivos de programa\\", -1, -1);
 					// Empty input means the prompt was cancelled, and the stored path is left
 					// unchanged on disk.
-					if ((pexterno2 == "")) {
+					if (pexterno2 == "") {
 						Microsoft.VisualBasic.Interaction.MsgBox("Acción cancelada", Microsoft.VisualBasic.MsgBoxStyle.Information,
 							"Aviso");
 					} else {
@@ -793,15 +759,12 @@ namespace OGCU2006
 						Microsoft.VisualBasic.Interaction.MsgBox("Dirección actualizada con éxito",
 							Microsoft.VisualBasic.MsgBoxStyle.Information, "Aviso");
 					}
-					Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 				}
-			} catch (Exception ex) {
-				Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
-				var ex2 = ex;
+			} catch (Exception) {
 				pexterno2 = Microsoft.VisualBasic.Interaction.InputBox(
 					"Programa, no encontrado en la dirección por defecto. Introduce la dirección del archivo.", "Programa No encontrado",
 					"C:\\Archivos de programa\\", -1, -1);
-				if ((pexterno2 == "")) {
+				if (pexterno2 == "") {
 					Microsoft.VisualBasic.Interaction.MsgBox("Acción cancelada", Microsoft.VisualBasic.MsgBoxStyle.Information,
 						"Aviso");
 				} else {
@@ -809,7 +772,6 @@ namespace OGCU2006
 					Microsoft.VisualBasic.Interaction.MsgBox("Dirección actualizada con éxito",
 						Microsoft.VisualBasic.MsgBoxStyle.Information, "Aviso");
 				}
-				Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 			}
 		}
 
@@ -831,10 +793,8 @@ namespace OGCU2006
 		/// </summary>
 		public void guardar_dir_externo2()
 		{
-			unchecked {
-				Microsoft.VisualBasic.FileSystem.FileOpen(1, "externo2.ogc", Microsoft.VisualBasic.OpenMode.Output,
-					(Microsoft.VisualBasic.OpenAccess)(-1), (Microsoft.VisualBasic.OpenShare)(-1), -1);
-			}
+			Microsoft.VisualBasic.FileSystem.FileOpen(1, "externo2.ogc", Microsoft.VisualBasic.OpenMode.Output,
+				Microsoft.VisualBasic.OpenAccess.Default, Microsoft.VisualBasic.OpenShare.Default, -1);
 			Microsoft.VisualBasic.FileSystem.Print(1, pexterno2);
 
 			Microsoft.VisualBasic.FileSystem.FileClose();
@@ -850,7 +810,7 @@ namespace OGCU2006
 			pexterno1 = Microsoft.VisualBasic.Interaction.InputBox(
 				"Introduce la dirección del archivo \'CalculOGametro.exe\'", "Programa No encontrado", "C:\\Archivos de programa\\", -1,
 				-1);
-			if ((pexterno1 == "")) {
+			if (pexterno1 == "") {
 				Microsoft.VisualBasic.Interaction.MsgBox("Acción cancelada", Microsoft.VisualBasic.MsgBoxStyle.Information, "Aviso");
 			} else {
 				guardar_dir_calculogametro();
@@ -867,7 +827,7 @@ namespace OGCU2006
 		{
 			pexterno2 = Microsoft.VisualBasic.Interaction.InputBox("Introduce la dirección del archivo.", "Programa No encontrado",
 				"C:\\Archivos de programa\\", -1, -1);
-			if ((pexterno2 == "")) {
+			if (pexterno2 == "") {
 				Microsoft.VisualBasic.Interaction.MsgBox("Acción cancelada", Microsoft.VisualBasic.MsgBoxStyle.Information, "Aviso");
 			} else {
 				guardar_dir_externo2();
@@ -883,35 +843,35 @@ namespace OGCU2006
 		/// </summary>
 		private void RadioButton4_CheckedChanged(System.Object sender, System.EventArgs e)
 		{
-			direccion = ("http://www.norvelcity.example/index.php?tag=calc");
+			direccion = "http://www.norvelcity.example/index.php?tag=calc";
 			tipo = 1;
 
 		}
 
 		private void RadioButton1_CheckedChanged(System.Object sender, System.EventArgs e)
 		{
-			direccion = ("http://drago-sim.com/index.php?lang=spanish");
+			direccion = "http://drago-sim.com/index.php?lang=spanish";
 			tipo = 1;
 
 		}
 
 		private void RadioButton5_CheckedChanged(System.Object sender, System.EventArgs e)
 		{
-			direccion = ("http://ogtools.com/missile.php");
+			direccion = "http://ogtools.com/missile.php";
 			tipo = 1;
 
 		}
 
 		private void RadioButton3_CheckedChanged(System.Object sender, System.EventArgs e)
 		{
-			direccion = ("http://www.mecahost.net/batallasOgame.php");
+			direccion = "http://www.mecahost.net/batallasOgame.php";
 			tipo = 1;
 
 		}
 
 		private void RadioButton2_CheckedChanged(System.Object sender, System.EventArgs e)
 		{
-			direccion = ("http://ogpcalc.php5.cz/index.php");
+			direccion = "http://ogpcalc.php5.cz/index.php";
 			tipo = 1;
 
 		}
