@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " AREA DE DISEŅO (PARA EDIFICIOS) "
+#Region " AREA DE DISEÑO (PARA EDIFICIOS) "
 
 #End Region
 
